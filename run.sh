@@ -29,7 +29,7 @@ fi
 export MONO_IOMAP=all
 if [ "${1:-}" = test ]; then
     dotnet build tests
-    xvfb-run -a mono ~/.nuget/packages/xunit.runner.console/2.9.3/tools/net48/xunit.console.exe \
+    xvfb-run -a mono "${NUGET_PACKAGES:-$HOME/.nuget/packages}"/xunit.runner.console/2.9.3/tools/net48/xunit.console.exe \
         tests/bin/Debug/net48/CitrusVerifierIntRec.Tests.dll
 else
     dotnet build src
